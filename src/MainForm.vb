@@ -70,4 +70,432 @@ Partial Public NotInheritable Class MainForm
         AddHandler SigningKeystoreToolStripMenuItem.Click, AddressOf SigningKeystoreToolStripMenuItem_Click
         AddHandler DocumentationToolStripMenuItem.Click, AddressOf DocumentationToolStripMenuItem_Click
     End Sub 'end constructor'
+    Private pro As Boolean
+    Private adUnitId As String = "", pushAppId As String = ""
+    Private blank, saved, keystore, keyAlias, keyPassword As String
+
+    Private Sub MainForm_Load()
+        blank = ProjectText()
+        saved = blank
+    End Sub
+
+    Private Sub MainForm_FormClosing(sender As Object, e As FormClosingEventArgs)
+        If ProjectText() = saved Then Return
+        Select Case MessageBox.Show("Save changes to this project?", "AppSingletons", MessageBoxButtons.YesNoCancel)
+            Case DialogResult.Yes
+                SaveToolStripMenuItem_Click()
+                e.Cancel = ProjectText() <> saved
+            Case DialogResult.Cancel
+                e.Cancel = True
+        End Select
+    End Sub
+
+    'Opens a page, picture or folder.
+    Private Sub Explore(target As String)
+        Process.Start("explorer.exe", target)
+    End Sub
+
+    Private Sub Page(name As String)
+        Explore(Configuration.ConfigurationManager.AppSettings("Website") & name)
+    End Sub
+
+    'The dialog's file or folder, or the given one when the dialog is cancelled.
+    Private Function Chosen(dialog As Object, current As String) As String
+        If dialog.ShowDialog() <> DialogResult.OK Then Return current
+        Return If(TypeOf dialog Is FolderBrowserDialog, dialog.SelectedPath, dialog.FileName)
+    End Function
+
+    'Removes what the pattern matches from the box's lower-cased text, with the caret at the end.
+    Private Sub Keep(box As TextBox, pattern As String)
+        Dim clean = System.Text.RegularExpressions.Regex.Replace(box.Text.ToLower(), pattern, "")
+        If clean <> box.Text Then box.Text = clean : box.SelectionStart = clean.Length
+    End Sub
+
+    Private Sub Button1_Click()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Return
+        If File.Exists(Path.Combine(FolderBrowserDialog1.SelectedPath, "index.html")) Then
+            TextBox1.Text = FolderBrowserDialog1.SelectedPath
+        Else
+            MessageBox.Show("This folder has no index.html.")
+        End If
+    End Sub
+
+    Private Sub local_CheckedChanged()
+        TextBox1.Enabled = local.Checked
+        Button1.Enabled = local.Checked
+    End Sub
+
+    Private Sub web_CheckedChanged()
+        TextBox3.Enabled = web.Checked
+        GroupBox2.Enabled = web.Checked
+    End Sub
+
+    Private Sub Button3_Click()
+        If local.Checked And TextBox1.Text = "" Then
+            MessageBox.Show("Choose the website folder first.")
+        ElseIf local.Checked Then
+            Explore(Path.Combine(TextBox1.Text, "index.html"))
+        ElseIf TextBox3.Text = "" Then
+            MessageBox.Show("Enter the website address first.")
+        Else
+            Explore(If(http.Checked, "http://", "https://") & TextBox3.Text)
+        End If
+    End Sub
+
+    Private Sub TextBox8_TextChanged()
+        Text = If(TextBox8.Text = "", "AppSingletons", TextBox8.Text & " - AppSingletons")
+    End Sub
+
+    Private Sub TextBox8_Leave()
+        If TextBox7.Text = "" Then TextBox7.Text = TextBox8.Text
+    End Sub
+
+    Private Sub TextBox5_TextChanged()
+        Keep(TextBox5, "[^a-z0-9_]")
+    End Sub
+
+    Private Sub TextBox6_TextChanged()
+        Keep(TextBox6, "[^a-z0-9_]")
+    End Sub
+
+    Private Sub TextBox7_TextChanged()
+        Keep(TextBox7, "[^a-z0-9_]")
+    End Sub
+
+    Private Sub TextBox9_TextChanged()
+        Keep(TextBox9, "[^0-9.]")
+    End Sub
+
+    Private Sub TextBox11_TextChanged()
+        Keep(TextBox11, "[^0-9]")
+    End Sub
+
+    Private Sub TextBox11_KeyPress(sender As Object, e As KeyPressEventArgs)
+        e.Handled = Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar)
+    End Sub
+
+    Private Sub duration_KeyPress(sender As Object, e As KeyPressEventArgs)
+        TextBox11_KeyPress(sender, e)
+    End Sub
+
+    Private Sub Button4_Click()
+        Dim icon = Chosen(OpenFileDialog1, PictureBox2.ImageLocation)
+        For Each box In {PictureBox2, PictureBox5, PictureBox6, PictureBox7, PictureBox8, PictureBox9}
+            box.ImageLocation = icon
+        Next
+    End Sub
+
+    Private Sub RadioButton4_CheckedChanged()
+        TextBox4.Enabled = RadioButton4.Checked
+        Button5.Enabled = RadioButton4.Checked
+    End Sub
+
+    Private Sub RadioButton6_CheckedChanged()
+        If RadioButton6.Checked Then TextBox4.Text = ""
+    End Sub
+
+    Private Sub RadioButton5_CheckedChanged()
+        If RadioButton5.Checked Then TextBox4.Text = ""
+    End Sub
+
+    Private Sub Button5_Click()
+        TextBox4.Text = Chosen(OpenFileDialog2, TextBox4.Text)
+    End Sub
+
+    Private Sub RadioButton7_CheckedChanged()
+        splashgroup.Enabled = RadioButton7.Checked
+    End Sub
+
+    Private Sub RadioButton9_CheckedChanged()
+        playbox.Enabled = Not RadioButton9.Checked
+    End Sub
+
+    Private Sub Button7_Click()
+        TextBox10.Text = Chosen(OpenFileDialog3, TextBox10.Text)
+        splashbox.ImageLocation = TextBox10.Text
+    End Sub
+
+    Private Sub PictureBox13_Click()
+        If TextBox10.Text = "" Then MessageBox.Show("Choose a splash image first.") Else Explore(TextBox10.Text)
+    End Sub
+
+    Private Sub PictureBox13_MouseEnter()
+        PictureBox13.BackColor = Color.MediumSeaGreen
+    End Sub
+
+    Private Sub PictureBox13_MouseLeave()
+        PictureBox13.BackColor = Color.SeaGreen
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged()
+        progressbox.Enabled = RadioButton1.Checked
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged()
+        Button8.Enabled = ComboBox1.SelectedIndex = 2
+        wheelbox.Visible = Button8.Enabled
+    End Sub
+
+    Private Sub PictureBox10_Click()
+        ComboBox1.SelectedIndex = (ComboBox1.SelectedIndex + 2) Mod 3
+    End Sub
+
+    Private Sub PictureBox11_Click()
+        ComboBox1.SelectedIndex = (ComboBox1.SelectedIndex + 1) Mod 3
+    End Sub
+
+    Private Sub Button8_Click()
+        wheelbox.ImageLocation = Chosen(wheelchoose, wheelbox.ImageLocation)
+    End Sub
+
+    Private Sub Button9_Click()
+        adUnitId = InputBox("AdMob ad unit ID:", , adUnitId)
+        RadioButton15.Checked = adUnitId <> ""
+        RadioButton14.Checked = adUnitId = ""
+    End Sub
+
+    Private Sub RadioButton15_Click()
+        If adUnitId = "" Then Button9_Click()
+    End Sub
+
+    Private Sub RadioButton14_Click()
+        adUnitId = ""
+    End Sub
+
+    Private Sub pushbtn1_Click()
+        If Not pro Or pushAppId = "" Then pushconfbtn_Click()
+    End Sub
+
+    Private Sub pushconfbtn_Click()
+        If pro Then
+            pushAppId = InputBox("Push service app ID:", , pushAppId)
+        Else
+            MessageBox.Show("Push notifications are part of Pro.")
+        End If
+        pushbtn1.Checked = pushAppId <> ""
+        pushbtn0.Checked = pushAppId = ""
+    End Sub
+
+    Private Sub pushbtn0_Click()
+        pushAppId = ""
+    End Sub
+
+    Private Sub Button2_Click()
+        TextBox2.Text = Chosen(FolderBrowserDialog2, TextBox2.Text)
+    End Sub
+
+    Private Sub Button6_Click()
+        If Directory.Exists(TextBox2.Text) Then Explore(TextBox2.Text) Else MessageBox.Show("Choose the output folder first.")
+    End Sub
+
+    Private Sub Build(release As Boolean)
+        Try
+            MessageBox.Show("The APK is ready: " & MakeApk(release))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub TestToolStripMenuItem_Click()
+        Build(False)
+    End Sub
+
+    Private Sub PictureBox4_Click()
+        Build(False)
+    End Sub
+
+    Private Sub ReleaseToolStripMenuItem_Click()
+        Build(True)
+    End Sub
+
+    Private Sub PictureBox4_MouseEnter()
+        PictureBox4.BackColor = Color.LightSteelBlue
+    End Sub
+
+    Private Sub PictureBox4_MouseLeave()
+        PictureBox4.BackColor = Color.SteelBlue
+    End Sub
+
+    'Runs a JDK tool; a non-zero exit raises an error carrying its output.
+    Private Sub Tool(name As String, arguments As String)
+        Dim p = Process.Start(New ProcessStartInfo(name, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim output = p.StandardOutput.ReadToEnd() & p.StandardError.ReadToEnd()
+        p.WaitForExit()
+        If p.ExitCode <> 0 Then Throw New ApplicationException(name & ": " & output)
+    End Sub
+
+    Private Sub NewKey(store As String, name As String, password As String, owner As String)
+        Tool("keytool", $"-genkeypair -keystore ""{store}"" -alias ""{name}"" -storepass ""{password}"" -keypass ""{password}"" -keyalg RSA -validity 10000 -dname ""CN={owner}""")
+    End Sub
+
+    Private Sub SigningKeystoreToolStripMenuItem_Click()
+        Dim dialog As New OpenFileDialog With {.Filter = "Keystore|*.keystore;*.jks", .CheckFileExists = False}
+        If dialog.ShowDialog() <> DialogResult.OK Then Return
+        Dim name = InputBox("Key alias:", , "release")
+        If name = "" Then Return
+        Dim password = InputBox("Keystore password:")
+        If password = "" Then Return
+        Try
+            If Not File.Exists(dialog.FileName) Then NewKey(dialog.FileName, name, password, TextBox8.Text)
+            keystore = dialog.FileName : keyAlias = name : keyPassword = password
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Friend Function MakeApk(release As Boolean) As String
+        Dim name = TextBox8.Text
+        If name = "" Then Throw New ApplicationException("Enter the app name.")
+        For Each part In {TextBox5.Text, TextBox6.Text, TextBox7.Text}
+            If Not part Like "[a-z]*" Then Throw New ApplicationException("Each part of the package name must start with a letter.")
+        Next
+        If local.Checked And TextBox1.Text = "" Then Throw New ApplicationException("Choose the website folder first.")
+        If web.Checked And TextBox3.Text = "" Then Throw New ApplicationException("Enter the website address first.")
+        If Not Directory.Exists(TextBox2.Text) Then Throw New ApplicationException("Choose the output folder first.")
+        If release And keystore = "" Then Throw New ApplicationException("Set the signing keystore first (Build > Signing keystore).")
+        Dim dir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()), assets = Path.Combine(dir, "assets")
+        Directory.CreateDirectory(assets)
+        Dim manifest = <manifest xmlns:android="http://schemas.android.com/apk/res/android" package=<%= TextBox5.Text & "." & TextBox6.Text & "." & TextBox7.Text %>
+                           android:versionCode=<%= TextBox11.Text %> android:versionName=<%= TextBox9.Text %>>
+                           <uses-sdk android:minSdkVersion=<%= Val(ComboBox3.Text) %>/>
+                           <uses-permission android:name="android.permission.INTERNET"/>
+                           <uses-permission android:name="android.permission.ACCESS_FINE_LOCATION"/>
+                           <application android:label=<%= name %> android:icon="@mipmap/ic_launcher">
+                               <activity android:name=".MainActivity" android:screenOrientation=<%= If(portrait.Checked, "portrait", If(landscape.Checked, "landscape", "unspecified")) %>/>
+                           </application>
+                       </manifest>
+        If Not gpsPromptCheck.Checked Then manifest.<uses-permission>(1).Remove()
+        manifest.Save(Path.Combine(dir, "AndroidManifest.xml"))
+        File.WriteAllText(Path.Combine(assets, "app.properties"), ProjectText())
+        If local.Checked Then FileIO.FileSystem.CopyDirectory(TextBox1.Text, Path.Combine(assets, "www"))
+        If RadioButton7.Checked And TextBox10.Text <> "" Then File.Copy(TextBox10.Text, Path.Combine(assets, "splash" & Path.GetExtension(TextBox10.Text)))
+        If ComboBox1.SelectedIndex = 2 And wheelbox.ImageLocation <> "" Then File.Copy(wheelbox.ImageLocation, Path.Combine(assets, "wheel.gif"))
+        If RadioButton4.Checked And TextBox4.Text <> "" Then File.Copy(TextBox4.Text, Path.Combine(assets, "offline.html"))
+        If PictureBox2.ImageLocation <> "" Then
+            Using icon = Image.FromFile(PictureBox2.ImageLocation)
+                Dim sizes = {48, 72, 96, 144, 192}, densities = {"mdpi", "hdpi", "xhdpi", "xxhdpi", "xxxhdpi"}
+                For i = 0 To 4
+                    Dim folder = Directory.CreateDirectory(Path.Combine(dir, "res", "mipmap-" & densities(i))).FullName
+                    Call New Bitmap(icon, sizes(i), sizes(i)).Save(Path.Combine(folder, "ic_launcher.png"), Imaging.ImageFormat.Png)
+                Next
+            End Using
+        End If
+        Dim apk = Path.Combine(TextBox2.Text, name & If(release, "", "-test") & ".apk")
+        File.Delete(apk)
+        Compression.ZipFile.CreateFromDirectory(dir, apk)
+        Directory.Delete(dir, True)
+        Dim store = keystore, account = keyAlias, password = keyPassword
+        If Not release Then
+            store = Path.Combine(Application.UserAppDataPath, "debug.keystore") : account = "androiddebugkey" : password = "android"
+            If Not File.Exists(store) Then NewKey(store, account, password, "Android Debug")
+        End If
+        Tool("jarsigner", $"-keystore ""{store}"" -storepass ""{password}"" -keypass ""{password}"" ""{apk}"" ""{account}""")
+        Return apk
+    End Function
+
+    'The project as "name=value" lines: each text box, check box, radio button, combo box and picture under its field name.
+    Friend Function ProjectText() As String
+        Dim text = ""
+        For Each field In GetType(MainForm).GetProperties(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly)
+            Dim value = field.GetValue(Me)
+            If Setting(value) IsNot Nothing Then text &= field.Name & "=" & CallByName(value, Setting(value), CallType.Get) & vbLf
+        Next
+        Return text & "adUnitId=" & adUnitId & vbLf & "pushAppId=" & pushAppId & vbLf
+    End Function
+
+    Private Function Setting(control As Object) As String
+        If TypeOf control Is TextBox Or TypeOf control Is ComboBox Then Return "Text"
+        If TypeOf control Is CheckBox Or TypeOf control Is RadioButton Then Return "Checked"
+        If TypeOf control Is PictureBox Then Return "ImageLocation"
+        Return Nothing
+    End Function
+
+    Friend Sub LoadProject(text As String)
+        For Each line In text.Split(vbLf)
+            Dim pair = line.Split({"="c}, 2)
+            If pair(0) = "adUnitId" Then
+                adUnitId = pair(1)
+            ElseIf pair(0) = "pushAppId" Then
+                pushAppId = pair(1)
+            ElseIf GetType(MainForm).GetProperty(pair(0), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) IsNot Nothing Then
+                Dim control = GetType(MainForm).GetProperty(pair(0), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Me)
+                If Setting(control) IsNot Nothing Then CallByName(control, Setting(control), CallType.Let, pair(1))
+            End If
+        Next
+    End Sub
+
+    Private Sub NewToolStripMenuItem_Click()
+        LoadProject(blank)
+        saved = blank
+    End Sub
+
+    Private Sub OpenToolStripMenuItem_Click()
+        If open_project_dialog.ShowDialog() <> DialogResult.OK Then Return
+        LoadProject(File.ReadAllText(open_project_dialog.FileName))
+        saved = ProjectText()
+    End Sub
+
+    Private Sub SaveToolStripMenuItem_Click()
+        If save_project_dialog.ShowDialog() <> DialogResult.OK Then Return
+        saved = ProjectText()
+        File.WriteAllText(save_project_dialog.FileName, saved)
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click()
+        Close()
+    End Sub
+
+    Private Sub OnlineHelpToolStripMenuItem1_Click()
+        Page("help")
+    End Sub
+
+    Private Sub DocumentationToolStripMenuItem_Click()
+        Page("docs")
+    End Sub
+
+    Private Sub OnlineFAQsToolStripMenuItem_Click()
+        Page("faq")
+    End Sub
+
+    Private Sub CommunityForumsToolStripMenuItem_Click()
+        Page("forum")
+    End Sub
+
+    Private Sub WriteToUsToolStripMenuItem_Click()
+        Page("contact")
+    End Sub
+
+    Private Sub CheckForUpdatesToolStripMenuItem1_Click()
+        Page("update?version=" & Application.ProductVersion)
+    End Sub
+
+    Private Sub BuyProToolStripMenuItem_Click()
+        Page("buy")
+    End Sub
+
+    Private Sub pushproicon_Click()
+        Page("buy")
+    End Sub
+
+    Private Sub AboutToolStripMenuItem1_Click()
+        MessageBox.Show(Application.ProductName & " " & Application.ProductVersion & vbLf & If(pro, "Pro edition", "Free edition"))
+    End Sub
+
+    Private Sub ActivateNowToolStripMenuItem_Click()
+        Dim key = InputBox("Licence key:")
+        If key = "" Then
+            MessageBox.Show("Enter your licence key.")
+        Else
+            MessageBox.Show(If(Activate(key), "Pro is active.", "This licence key is not valid."))
+        End If
+    End Sub
+
+    'Asks the licence server; only its answer "valid" turns Pro on.
+    Friend Overloads Function Activate(key As String) As Boolean
+        Try
+            If New Net.WebClient().DownloadString(Configuration.ConfigurationManager.AppSettings("Website") & "licence?key=" & Uri.EscapeDataString(key)) = "valid" Then pro = True : Return True
+        Catch
+        End Try
+        Return False
+    End Function
 End Class
