@@ -164,207 +164,192 @@ Partial Class MainForm
     Friend WithEvents DocumentationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        components = New System.ComponentModel.Container()
+        'Every control field starts as a new control with its defaults; what differs is set below.
+        For Each field In GetType(MainForm).GetProperties(Fields)
+            field.SetValue(Me, Activator.CreateInstance(field.PropertyType))
+        Next
+        components = New ComponentModel.Container
         timercopy = New Timer(components)
-        FolderBrowserDialog1 = New FolderBrowserDialog
-        FolderBrowserDialog2 = New FolderBrowserDialog
-        OpenFileDialog1 = New OpenFileDialog With {.Filter = "PNG image|*.png"}
-        OpenFileDialog2 = New OpenFileDialog With {.Filter = "HTML page|*.html;*.htm"}
-        OpenFileDialog3 = New OpenFileDialog With {.Filter = "Image|*.png;*.jpg;*.jpeg"}
-        wheelchoose = New OpenFileDialog With {.Filter = "GIF image|*.gif"}
-        open_project_dialog = New OpenFileDialog With {.Filter = "AppSingletons project|*.asproj"}
-        save_project_dialog = New SaveFileDialog With {.Filter = "AppSingletons project|*.asproj"}
+        OpenFileDialog1.Filter = "PNG|*.png"
+        OpenFileDialog2.Filter = "HTML|*.html;*.htm"
+        OpenFileDialog3.Filter = "Image|*.png;*.jpg;*.jpeg"
+        wheelchoose.Filter = "GIF|*.gif"
+        open_project_dialog.Filter = "AppSingletons project|*.asproj"
+        save_project_dialog.Filter = open_project_dialog.Filter
+        With MenuStrip1.Items
+            FileToolStripMenuItem = .Add("File")
+            BuildToolStripMenuItem = .Add("Build")
+            HelpToolStripMenuItem = .Add("Help")
+            CheckForUpdatesToolStripMenuItem = .Add("Updates")
+            AboutToolStripMenuItem = .Add("About")
+            BuyProToolStripMenuItem = .Add("Buy Pro")
+            ActivateNowToolStripMenuItem = .Add("Activate now")
+        End With
+        With FileToolStripMenuItem.DropDownItems
+            NewToolStripMenuItem = .Add("New project")
+            OpenToolStripMenuItem = .Add("Open project...")
+            SaveToolStripMenuItem = .Add("Save project...")
+            ExitToolStripMenuItem = .Add("Exit")
+        End With
+        With BuildToolStripMenuItem.DropDownItems
+            TestToolStripMenuItem = .Add("Test APK")
+            ReleaseToolStripMenuItem = .Add("Release APK")
+            SigningKeystoreToolStripMenuItem = .Add("Signing keystore...")
+        End With
+        With HelpToolStripMenuItem.DropDownItems
+            OnlineHelpToolStripMenuItem1 = .Add("Online help")
+            DocumentationToolStripMenuItem = .Add("Documentation")
+            OnlineFAQsToolStripMenuItem = .Add("Online FAQs")
+            CommunityForumsToolStripMenuItem = .Add("Community forums")
+            WriteToUsToolStripMenuItem = .Add("Write to us")
+        End With
+        CheckForUpdatesToolStripMenuItem1 = CheckForUpdatesToolStripMenuItem.DropDownItems.Add("Check for updates")
+        AboutToolStripMenuItem1 = AboutToolStripMenuItem.DropDownItems.Add("About AppSingletons")
 
-        MenuStrip1 = New MenuStrip
-        FileToolStripMenuItem = New ToolStripMenuItem("File")
-        NewToolStripMenuItem = New ToolStripMenuItem("New project")
-        OpenToolStripMenuItem = New ToolStripMenuItem("Open project...")
-        SaveToolStripMenuItem = New ToolStripMenuItem("Save project...")
-        ExitToolStripMenuItem = New ToolStripMenuItem("Exit")
-        BuildToolStripMenuItem = New ToolStripMenuItem("Build")
-        TestToolStripMenuItem = New ToolStripMenuItem("Test APK")
-        ReleaseToolStripMenuItem = New ToolStripMenuItem("Release APK")
-        SigningKeystoreToolStripMenuItem = New ToolStripMenuItem("Signing keystore...")
-        HelpToolStripMenuItem = New ToolStripMenuItem("Help")
-        OnlineHelpToolStripMenuItem1 = New ToolStripMenuItem("Online help")
-        DocumentationToolStripMenuItem = New ToolStripMenuItem("Documentation")
-        OnlineFAQsToolStripMenuItem = New ToolStripMenuItem("Online FAQs")
-        CommunityForumsToolStripMenuItem = New ToolStripMenuItem("Community forums")
-        WriteToUsToolStripMenuItem = New ToolStripMenuItem("Write to us")
-        CheckForUpdatesToolStripMenuItem = New ToolStripMenuItem("Updates")
-        CheckForUpdatesToolStripMenuItem1 = New ToolStripMenuItem("Check for updates")
-        AboutToolStripMenuItem = New ToolStripMenuItem("About")
-        AboutToolStripMenuItem1 = New ToolStripMenuItem("About AppSingletons")
-        BuyProToolStripMenuItem = New ToolStripMenuItem("Buy Pro")
-        ActivateNowToolStripMenuItem = New ToolStripMenuItem("Activate now")
-        FileToolStripMenuItem.DropDownItems.AddRange({NewToolStripMenuItem, OpenToolStripMenuItem, SaveToolStripMenuItem, ExitToolStripMenuItem})
-        BuildToolStripMenuItem.DropDownItems.AddRange({TestToolStripMenuItem, ReleaseToolStripMenuItem, SigningKeystoreToolStripMenuItem})
-        HelpToolStripMenuItem.DropDownItems.AddRange({OnlineHelpToolStripMenuItem1, DocumentationToolStripMenuItem, OnlineFAQsToolStripMenuItem, CommunityForumsToolStripMenuItem, WriteToUsToolStripMenuItem})
-        CheckForUpdatesToolStripMenuItem.DropDownItems.Add(CheckForUpdatesToolStripMenuItem1)
-        AboutToolStripMenuItem.DropDownItems.Add(AboutToolStripMenuItem1)
-        MenuStrip1.Items.AddRange({FileToolStripMenuItem, BuildToolStripMenuItem, HelpToolStripMenuItem, CheckForUpdatesToolStripMenuItem, AboutToolStripMenuItem, BuyProToolStripMenuItem, ActivateNowToolStripMenuItem})
+        GroupBox1.Text = "Website"
+        Label5.Text = "Source:"
+        local.Text = "Local folder"
+        local.Checked = True
+        web.Text = "Online website"
+        Label1.Text = "Folder:"
+        TextBox1.ReadOnly = True
+        TextBox1.Width = 270
+        Button1.Text = "Browse..."
+        Label3.Text = "Address:"
+        TextBox3.Enabled = False
+        TextBox3.Width = 262
+        Button3.Text = "Preview"
+        GroupBox2.Text = "Protocol"
+        GroupBox2.Enabled = False
+        GroupBox2.Size = New Size(200, 42)
+        http.Text = "http://"
+        https.Text = "https://"
+        https.Checked = True
 
-        GroupBox1 = New GroupBox With {.Text = "Website", .Bounds = New Rectangle(10, 30, 455, 146)}
-        Label5 = New Label With {.Text = "Source:"}
-        local = New RadioButton With {.Text = "Local folder", .Checked = True}
-        web = New RadioButton With {.Text = "Online website"}
-        Label1 = New Label With {.Text = "Folder:"}
-        TextBox1 = New TextBox With {.ReadOnly = True, .Width = 270}
-        Button1 = New Button With {.Text = "Browse..."}
-        Label3 = New Label With {.Text = "Address:"}
-        TextBox3 = New TextBox With {.Enabled = False, .Width = 262}
-        Button3 = New Button With {.Text = "Preview"}
-        GroupBox2 = New GroupBox With {.Text = "Protocol", .Enabled = False, .Bounds = New Rectangle(8, 98, 200, 42)}
-        http = New RadioButton With {.Text = "http://"}
-        https = New RadioButton With {.Text = "https://", .Checked = True}
-        Row(GroupBox1, 18, Label5, local, web)
-        Row(GroupBox1, 44, Label1, TextBox1, Button1)
-        Row(GroupBox1, 70, Label3, TextBox3, Button3)
-        Row(GroupBox2, 15, http, https)
-        GroupBox1.Controls.Add(GroupBox2)
-
-        appinfo = New GroupBox With {.Text = "App", .Bounds = New Rectangle(10, 180, 455, 128)}
-        Label12 = New Label With {.Text = "App name:"}
-        TextBox8 = New TextBox With {.Width = 250}
-        pname = New Label With {.Text = "Package name:"}
-        TextBox5 = New TextBox With {.Text = "com", .Width = 60}
-        Label11 = New Label With {.Text = "."}
-        TextBox6 = New TextBox With {.Width = 110}
-        dot = New Label With {.Text = "."}
-        TextBox7 = New TextBox With {.Width = 110}
-        Label13 = New Label With {.Text = "Version name, code:"}
-        TextBox9 = New TextBox With {.Text = "1.0", .Width = 60}
-        TextBox11 = New TextBox With {.Text = "1", .Width = 50}
-        Label17 = New Label With {.Text = "Minimum Android:"}
-        ComboBox3 = New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Width = 140}
+        appinfo.Text = "App"
+        Label12.Text = "App name:"
+        TextBox8.Width = 250
+        pname.Text = "Package name:"
+        TextBox5.Text = "com"
+        TextBox5.Width = 60
+        Label11.Text = "."
+        dot.Text = "."
+        Label13.Text = "Version name, code:"
+        TextBox9.Text = "1.0"
+        TextBox9.Width = 60
+        TextBox11.Text = "1"
+        TextBox11.Width = 50
+        Label17.Text = "Minimum Android:"
+        ComboBox3.DropDownStyle = ComboBoxStyle.DropDownList
+        ComboBox3.Width = 140
         ComboBox3.Items.AddRange({"16 (Android 4.1)", "19 (Android 4.4)", "21 (Android 5.0)", "23 (Android 6.0)", "26 (Android 8.0)"})
         ComboBox3.SelectedIndex = 2
-        PictureBox12 = New PictureBox With {.Size = New Size(22, 22)}
-        Row(appinfo, 18, Label12, TextBox8)
-        Row(appinfo, 44, pname, TextBox5, Label11, TextBox6, dot, TextBox7)
-        Row(appinfo, 70, Label13, TextBox9, TextBox11)
-        Row(appinfo, 96, Label17, ComboBox3, PictureBox12)
 
-        GroupBox3 = New GroupBox With {.Text = "App icon", .Bounds = New Rectangle(10, 312, 455, 92)}
-        Label2 = New Label With {.Text = "Square PNG:"}
-        Button4 = New Button With {.Text = "Choose..."}
-        PictureBox2 = New PictureBox With {.Size = New Size(64, 64)}
-        PictureBox5 = New PictureBox With {.Size = New Size(48, 48)}
-        PictureBox6 = New PictureBox With {.Size = New Size(40, 40)}
-        PictureBox7 = New PictureBox With {.Size = New Size(32, 32)}
-        PictureBox8 = New PictureBox With {.Size = New Size(24, 24)}
-        PictureBox9 = New PictureBox With {.Size = New Size(16, 16)}
-        Row(GroupBox3, 18, Label2, Button4, PictureBox2, PictureBox5, PictureBox6, PictureBox7, PictureBox8, PictureBox9)
+        GroupBox3.Text = "App icon"
+        Label2.Text = "Square PNG:"
+        Button4.Text = "Choose..."
+        PictureBox2.Size = New Size(64, 64)
 
-        GroupBox5 = New GroupBox With {.Text = "Offline page", .Bounds = New Rectangle(10, 408, 455, 100)}
-        Label10 = New Label With {.Text = "When the page can't load, show:"}
-        RadioButton6 = New RadioButton With {.Text = "Built-in page", .Checked = True}
-        RadioButton5 = New RadioButton With {.Text = "Nothing"}
-        RadioButton4 = New RadioButton With {.Text = "My page:"}
-        TextBox4 = New TextBox With {.ReadOnly = True, .Enabled = False, .Width = 280}
-        Button5 = New Button With {.Text = "Browse...", .Enabled = False}
-        Row(GroupBox5, 18, Label10)
-        Row(GroupBox5, 42, RadioButton6, RadioButton5, RadioButton4)
-        Row(GroupBox5, 68, TextBox4, Button5)
+        GroupBox5.Text = "Offline page"
+        Label10.Text = "When the page can't load, show:"
+        RadioButton6.Text = "Built-in page"
+        RadioButton6.Checked = True
+        RadioButton5.Text = "Nothing"
+        RadioButton4.Text = "My page:"
+        TextBox4.ReadOnly = True
+        TextBox4.Enabled = False
+        TextBox4.Width = 280
+        Button5.Text = "Browse..."
+        Button5.Enabled = False
 
-        TextBox2 = New TextBox With {.ReadOnly = True, .Width = 190}
-        Button2 = New Button With {.Text = "Output folder..."}
-        Button6 = New Button With {.Text = "Open folder"}
-        PictureBox4 = New PictureBox With {.BackColor = Color.SteelBlue, .Size = New Size(150, 44)}
-        PictureBox1 = New PictureBox With {.Size = New Size(100, 44)}
-        Row(Me, 520, TextBox2, Button2, Button6)
-        Row(Me, 552, PictureBox4, PictureBox1)
+        TextBox2.ReadOnly = True
+        TextBox2.Width = 130
+        Button2.Text = "Output folder..."
+        Button6.Text = "Open folder"
+        PictureBox4.BackColor = Color.SteelBlue
+        PictureBox4.Size = New Size(80, 23)
 
-        GroupBox6 = New GroupBox With {.Text = "Splash screen", .Bounds = New Rectangle(475, 30, 455, 130)}
-        Label15 = New Label With {.Text = "Splash screen:"}
-        RadioButton7 = New RadioButton With {.Text = "Show"}
-        RadioButton9 = New RadioButton With {.Text = "Hide", .Checked = True}
-        splashgroup = New GroupBox With {.Enabled = False, .Bounds = New Rectangle(8, 42, 439, 40)}
-        TextBox10 = New TextBox With {.ReadOnly = True, .Width = 250}
-        Button7 = New Button With {.Text = "Choose..."}
-        splashbox = New PictureBox With {.Size = New Size(24, 24)}
-        playbox = New GroupBox With {.Enabled = False, .Bounds = New Rectangle(8, 84, 439, 40)}
-        Label8 = New Label With {.Text = "Show for"}
-        duration = New TextBox With {.Text = "3", .Width = 30}
-        Label9 = New Label With {.Text = "seconds"}
-        PictureBox13 = New PictureBox With {.BackColor = Color.SeaGreen, .Size = New Size(24, 24)}
-        Row(GroupBox6, 18, Label15, RadioButton7, RadioButton9)
-        Row(splashgroup, 11, TextBox10, Button7, splashbox)
-        Row(playbox, 11, Label8, duration, Label9, PictureBox13)
-        GroupBox6.Controls.AddRange({splashgroup, playbox})
+        GroupBox6.Text = "Splash screen"
+        Label15.Text = "Splash screen:"
+        RadioButton7.Text = "Show"
+        RadioButton9.Text = "Hide"
+        RadioButton9.Checked = True
+        splashgroup.Enabled = False
+        splashgroup.Size = New Size(250, 36)
+        TextBox10.ReadOnly = True
+        TextBox10.Width = 110
+        Button7.Text = "Choose..."
+        playbox.Enabled = False
+        playbox.Size = New Size(189, 36)
+        Label8.Text = "Show for"
+        duration.Text = "3"
+        duration.Width = 30
+        Label9.Text = "seconds"
+        PictureBox13.BackColor = Color.SeaGreen
 
-        GroupBox4 = New GroupBox With {.Text = "Loading wheel", .Bounds = New Rectangle(475, 164, 455, 88)}
-        Label4 = New Label With {.Text = "Loading wheel:"}
-        RadioButton1 = New RadioButton With {.Text = "Show", .Checked = True}
-        RadioButton3 = New RadioButton With {.Text = "Hide"}
-        progressbox = New GroupBox With {.Bounds = New Rectangle(8, 42, 439, 40)}
-        PictureBox10 = New PictureBox With {.BackColor = Color.Silver, .Size = New Size(20, 20)}
-        ComboBox1 = New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Width = 110}
+        GroupBox4.Text = "Loading wheel"
+        Label4.Text = "Loading wheel:"
+        RadioButton1.Text = "Show"
+        RadioButton1.Checked = True
+        RadioButton3.Text = "Hide"
+        progressbox.Size = New Size(439, 36)
+        PictureBox10.BackColor = Color.Silver
+        ComboBox1.DropDownStyle = ComboBoxStyle.DropDownList
         ComboBox1.Items.AddRange({"Spinner", "Bar", "Custom GIF"})
         ComboBox1.SelectedIndex = 0
-        PictureBox11 = New PictureBox With {.BackColor = Color.Silver, .Size = New Size(20, 20)}
-        Button8 = New Button With {.Text = "Choose GIF...", .Enabled = False}
-        wheelbox = New PictureBox With {.Size = New Size(24, 24), .Visible = False}
-        Row(GroupBox4, 18, Label4, RadioButton1, RadioButton3)
-        Row(progressbox, 11, PictureBox10, ComboBox1, PictureBox11, Button8, wheelbox)
-        GroupBox4.Controls.Add(progressbox)
+        PictureBox11.BackColor = Color.Silver
+        Button8.Text = "Choose GIF..."
+        Button8.Enabled = False
+        wheelbox.Visible = False
 
-        metadata = New GroupBox With {.Text = "Display", .Bounds = New Rectangle(475, 256, 455, 100)}
-        Label6 = New Label With {.Text = "Orientation:"}
-        autorotate = New RadioButton With {.Text = "Auto-rotate", .Checked = True}
-        portrait = New RadioButton With {.Text = "Portrait"}
-        landscape = New RadioButton With {.Text = "Landscape"}
-        titlecheck = New CheckBox With {.Text = "Title bar"}
-        fullscreen = New CheckBox With {.Text = "Full screen"}
-        zoomcheck = New CheckBox With {.Text = "Zoom buttons"}
-        gesturezoom = New CheckBox With {.Text = "Pinch to zoom"}
-        overviewmodecheck = New CheckBox With {.Text = "Fit page to screen"}
-        wideviewcheck = New CheckBox With {.Text = "Wide viewport"}
-        scrollcheck = New CheckBox With {.Text = "Scroll bars"}
-        selectcheck = New CheckBox With {.Text = "Text selection"}
-        Row(metadata, 18, Label6, autorotate, portrait, landscape)
-        Row(metadata, 44, titlecheck, fullscreen, zoomcheck, gesturezoom)
-        Row(metadata, 70, overviewmodecheck, wideviewcheck, scrollcheck, selectcheck)
+        metadata.Text = "Display"
+        Label6.Text = "Orientation:"
+        autorotate.Text = "Auto-rotate"
+        autorotate.Checked = True
+        portrait.Text = "Portrait"
+        landscape.Text = "Landscape"
+        titlecheck.Text = "Title bar"
+        fullscreen.Text = "Full screen"
+        zoomcheck.Text = "Zoom buttons"
+        gesturezoom.Text = "Pinch to zoom"
+        overviewmodecheck.Text = "Fit page to screen"
+        wideviewcheck.Text = "Wide viewport"
+        scrollcheck.Text = "Scroll bars"
+        selectcheck.Text = "Text selection"
 
-        GroupBox7 = New GroupBox With {.Text = "Behaviour", .Bounds = New Rectangle(475, 360, 455, 126)}
-        Label18 = New Label With {.Text = "Back button:"}
-        exitmode0 = New RadioButton With {.Text = "Goes back", .Checked = True}
-        exitmode2 = New RadioButton With {.Text = "Exits the app"}
-        confexitcheck = New CheckBox With {.Text = "Confirm exit"}
-        extlinkcheck = New CheckBox With {.Text = "Other sites in the browser"}
-        longclickcheck = New CheckBox With {.Text = "Long press"}
-        formdatacheck = New CheckBox With {.Text = "Remember form data"}
-        flashcheck = New CheckBox With {.Text = "Plug-ins"}
-        gpsPromptCheck = New CheckBox With {.Text = "Location (GPS)"}
-        Label14 = New Label With {.Text = "Share text:"}
-        sharetext = New TextBox With {.Width = 340}
-        Row(GroupBox7, 18, Label18, exitmode0, exitmode2)
-        Row(GroupBox7, 44, confexitcheck, extlinkcheck, longclickcheck)
-        Row(GroupBox7, 70, formdatacheck, flashcheck, gpsPromptCheck)
-        Row(GroupBox7, 96, Label14, sharetext)
+        GroupBox7.Text = "Behaviour"
+        Label18.Text = "Back button:"
+        exitmode0.Text = "Goes back"
+        exitmode0.Checked = True
+        exitmode2.Text = "Exits the app"
+        confexitcheck.Text = "Confirm exit"
+        extlinkcheck.Text = "Other sites in the browser"
+        longclickcheck.Text = "Long press"
+        formdatacheck.Text = "Remember form data"
+        flashcheck.Text = "Plug-ins"
+        gpsPromptCheck.Text = "Location (GPS)"
+        Label14.Text = "Share text:"
+        sharetext.Width = 340
 
-        GroupBox13 = New GroupBox With {.Text = "Cache", .Bounds = New Rectangle(475, 490, 455, 46)}
-        Label16 = New Label With {.Text = "Cache:"}
-        highcache = New RadioButton With {.Text = "High"}
-        defaultcache = New RadioButton With {.Text = "Default", .Checked = True}
-        nocache = New RadioButton With {.Text = "None"}
-        Row(GroupBox13, 16, Label16, highcache, defaultcache, nocache)
+        GroupBox13.Text = "Cache"
+        Label16.Text = "Cache:"
+        highcache.Text = "High"
+        defaultcache.Text = "Default"
+        defaultcache.Checked = True
+        nocache.Text = "None"
 
-        adbox = New GroupBox With {.Text = "Ads", .Bounds = New Rectangle(475, 540, 224, 74)}
-        RadioButton14 = New RadioButton With {.Text = "No ads", .Checked = True}
-        RadioButton15 = New RadioButton With {.Text = "AdMob"}
-        Button9 = New Button With {.Text = "Ad unit ID..."}
-        PictureBox3 = New PictureBox With {.Size = New Size(22, 22)}
-        Row(adbox, 18, RadioButton14, RadioButton15)
-        Row(adbox, 44, Button9, PictureBox3)
+        adbox.Text = "Ads"
+        RadioButton14.Text = "No ads"
+        RadioButton14.Checked = True
+        RadioButton15.Text = "AdMob"
+        Button9.Text = "Ad unit ID..."
 
-        pushbox = New GroupBox With {.Text = "Push notifications", .Bounds = New Rectangle(706, 540, 224, 74)}
-        pushbtn0 = New RadioButton With {.Text = "Off", .Checked = True}
-        pushbtn1 = New RadioButton With {.Text = "On"}
-        pushconfbtn = New Button With {.Text = "Configure..."}
-        pushproicon = New PictureBox With {.BackColor = Color.Gold, .Size = New Size(22, 22)}
-        Row(pushbox, 18, pushbtn0, pushbtn1)
-        Row(pushbox, 44, pushconfbtn, pushproicon)
+        pushbox.Text = "Push notifications"
+        pushbtn0.Text = "Off"
+        pushbtn0.Checked = True
+        pushbtn1.Text = "On"
+        pushconfbtn.Text = "Configure..."
+        pushproicon.BackColor = Color.Gold
 
         For Each p In {PictureBox2, PictureBox5, PictureBox6, PictureBox7, PictureBox8, PictureBox9, splashbox, wheelbox}
             p.SizeMode = PictureBoxSizeMode.Zoom
@@ -373,18 +358,49 @@ Partial Class MainForm
         For Each p In {PictureBox4, PictureBox13, PictureBox10, PictureBox11, pushproicon}
             p.Cursor = Cursors.Hand
         Next
-        Controls.AddRange({MenuStrip1, GroupBox1, appinfo, GroupBox3, GroupBox5, GroupBox6, GroupBox4, metadata, GroupBox7, GroupBox13, adbox, pushbox})
-        MainMenuStrip = MenuStrip1
-        ClientSize = New Size(940, 622)
+        For Each p In {PictureBox5, PictureBox6, PictureBox7, PictureBox8, PictureBox9, PictureBox13, PictureBox10, PictureBox11, pushproicon, PictureBox1, PictureBox3, PictureBox12, splashbox, wheelbox}
+            p.Size = New Size(22, 22)
+        Next
+        Row(GroupBox2, 15, http, https)
+        Row(GroupBox1, 18, Label5, local, web, Nothing, Label1, TextBox1, Button1, Nothing, Label3, TextBox3, Button3, Nothing, GroupBox2)
+        Row(appinfo, 18, Label12, TextBox8, Nothing, pname, TextBox5, Label11, TextBox6, dot, TextBox7, Nothing, Label13, TextBox9, TextBox11, Nothing, Label17, ComboBox3, PictureBox12)
+        Row(GroupBox3, 18, Label2, Button4, PictureBox2, PictureBox5, PictureBox6, PictureBox7, PictureBox8, PictureBox9)
+        Row(GroupBox5, 18, Label10, Nothing, RadioButton6, RadioButton5, RadioButton4, Nothing, TextBox4, Button5)
+        Row(Me, 568, TextBox2, Button2, Button6, PictureBox4, PictureBox1)
+        Row(splashgroup, 9, TextBox10, Button7, splashbox)
+        Row(playbox, 9, Label8, duration, Label9, PictureBox13)
+        Row(GroupBox6, 18, Label15, RadioButton7, RadioButton9, Nothing, splashgroup, playbox)
+        Row(progressbox, 9, PictureBox10, ComboBox1, PictureBox11, Button8, wheelbox)
+        Row(GroupBox4, 18, Label4, RadioButton1, RadioButton3, Nothing, progressbox)
+        Row(metadata, 18, Label6, autorotate, portrait, landscape, Nothing, titlecheck, fullscreen, zoomcheck, gesturezoom, Nothing, overviewmodecheck, wideviewcheck, scrollcheck, selectcheck)
+        Row(GroupBox7, 18, Label18, exitmode0, exitmode2, Nothing, confexitcheck, extlinkcheck, longclickcheck, Nothing, formdatacheck, flashcheck, gpsPromptCheck, Nothing, Label14, sharetext)
+        Row(GroupBox13, 16, Label16, highcache, defaultcache, nocache)
+        Row(adbox, 18, RadioButton14, RadioButton15, Button9, PictureBox3)
+        Row(pushbox, 18, pushbtn0, pushbtn1, pushconfbtn, pushproicon)
+        Controls.Add(MenuStrip1)
+        Column(10, GroupBox1, appinfo, GroupBox3, GroupBox5, GroupBox13)
+        Column(475, GroupBox6, GroupBox4, metadata, GroupBox7, adbox, pushbox)
+        ClientSize = New Size(940, 600)
         Text = "AppSingletons"
     End Sub
 
-    'Puts a row of controls side by side at height y of a container; labels and buttons size to their text.
+    'Stacks boxes down the form, each as tall as its contents.
+    Private Sub Column(x As Integer, ParamArray boxes As Control())
+        Dim y = 28
+        For Each box In boxes
+            box.Bounds = New Rectangle(x, y, 455, box.Controls.Cast(Of Control).Max(Function(c) c.Bottom) + 8)
+            Controls.Add(box)
+            y = box.Bottom + 4
+        Next
+    End Sub
+
+    'Puts controls side by side from height y of a box; Nothing starts the next row.
     Private Sub Row(box As Control, y As Integer, ParamArray cs As Control())
         Dim x = 8
         For Each c In cs
+            If c Is Nothing Then x = 8 : y += 26 : Continue For
             If TypeOf c Is Label OrElse TypeOf c Is ButtonBase Then c.AutoSize = True : c.Size = c.PreferredSize
-            c.Location = New Point(x, y + If(TypeOf c Is Label, 3, 0))
+            c.Location = New Point(x, y)
             box.Controls.Add(c)
             x += c.Width + 6
         Next

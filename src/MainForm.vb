@@ -71,8 +71,10 @@ Partial Public NotInheritable Class MainForm
         AddHandler DocumentationToolStripMenuItem.Click, AddressOf DocumentationToolStripMenuItem_Click
     End Sub 'end constructor'
     Private pro As Boolean
-    Private adUnitId As String = "", pushAppId As String = ""
+    Private adUnitId, pushAppId As String
     Private blank, saved, keystore, keyAlias, keyPassword As String
+    Private ReadOnly website As String = Configuration.ConfigurationManager.AppSettings("Website")
+    Private Const Fields = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly
 
     Private Sub MainForm_Load()
         blank = ProjectText()
@@ -81,31 +83,24 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub MainForm_FormClosing(sender As Object, e As FormClosingEventArgs)
         If ProjectText() = saved Then Return
-        Select Case MessageBox.Show("Save changes to this project?", "AppSingletons", MessageBoxButtons.YesNoCancel)
-            Case DialogResult.Yes
-                SaveToolStripMenuItem_Click()
-                e.Cancel = ProjectText() <> saved
-            Case DialogResult.Cancel
-                e.Cancel = True
-        End Select
+        Dim answer = MessageBox.Show("Save changes to this project?", Text, MessageBoxButtons.YesNoCancel)
+        If answer = DialogResult.Yes Then SaveToolStripMenuItem_Click()
+        e.Cancel = answer <> DialogResult.No And ProjectText() <> saved
     End Sub
 
-    'Opens a page, picture or folder.
     Private Sub Explore(target As String)
         Process.Start("explorer.exe", target)
     End Sub
 
     Private Sub Page(name As String)
-        Explore(Configuration.ConfigurationManager.AppSettings("Website") & name)
+        Explore(website & name)
     End Sub
 
-    'The dialog's file or folder, or the given one when the dialog is cancelled.
     Private Function Chosen(dialog As Object, current As String) As String
         If dialog.ShowDialog() <> DialogResult.OK Then Return current
         Return If(TypeOf dialog Is FolderBrowserDialog, dialog.SelectedPath, dialog.FileName)
     End Function
 
-    'Removes what the pattern matches from the box's lower-cased text, with the caret at the end.
     Private Sub Keep(box As TextBox, pattern As String)
         Dim clean = System.Text.RegularExpressions.Regex.Replace(box.Text.ToLower(), pattern, "")
         If clean <> box.Text Then box.Text = clean : box.SelectionStart = clean.Length
@@ -113,11 +108,7 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub Button1_Click()
         If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Return
-        If File.Exists(Path.Combine(FolderBrowserDialog1.SelectedPath, "index.html")) Then
-            TextBox1.Text = FolderBrowserDialog1.SelectedPath
-        Else
-            MessageBox.Show("This folder has no index.html.")
-        End If
+        If File.Exists(FolderBrowserDialog1.SelectedPath & "/index.html") Then TextBox1.Text = FolderBrowserDialog1.SelectedPath Else MessageBox.Show("This folder has no index.html.")
     End Sub
 
     Private Sub local_CheckedChanged()
@@ -131,15 +122,21 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub Button3_Click()
-        If local.Checked And TextBox1.Text = "" Then
-            MessageBox.Show("Choose the website folder first.")
-        ElseIf local.Checked Then
-            Explore(Path.Combine(TextBox1.Text, "index.html"))
-        ElseIf TextBox3.Text = "" Then
-            MessageBox.Show("Enter the website address first.")
-        Else
-            Explore(If(http.Checked, "http://", "https://") & TextBox3.Text)
-        End If
+        Report(Sub() Explore(Site()))
+    End Sub
+
+    Private Function Site() As String
+        Refuse(local.Checked And TextBox1.Text = "", "Choose the website folder first.")
+        Refuse(web.Checked And TextBox3.Text = "", "Enter the website address first.")
+        Return If(local.Checked, Path.Combine(TextBox1.Text, "index.html"), If(http.Checked, "http://", "https://") & TextBox3.Text)
+    End Function
+
+    Private Sub Report(job As Action)
+        Try
+            job()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub TextBox8_TextChanged()
@@ -267,11 +264,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub pushconfbtn_Click()
-        If pro Then
-            pushAppId = InputBox("Push service app ID:", , pushAppId)
-        Else
-            MessageBox.Show("Push notifications are part of Pro.")
-        End If
+        If pro Then pushAppId = InputBox("Push service app ID:", , pushAppId) Else MessageBox.Show("Push notifications are part of Pro.")
         pushbtn1.Checked = pushAppId <> ""
         pushbtn0.Checked = pushAppId = ""
     End Sub
@@ -289,11 +282,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub Build(release As Boolean)
-        Try
-            MessageBox.Show("The APK is ready: " & MakeApk(release))
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        Report(Sub() MessageBox.Show("The APK is ready: " & MakeApk(release)))
     End Sub
 
     Private Sub TestToolStripMenuItem_Click()
@@ -316,10 +305,9 @@ Partial Public NotInheritable Class MainForm
         PictureBox4.BackColor = Color.SteelBlue
     End Sub
 
-    'Runs a JDK tool; a non-zero exit raises an error carrying its output.
     Private Sub Tool(name As String, arguments As String)
-        Dim p = Process.Start(New ProcessStartInfo(name, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-        Dim output = p.StandardOutput.ReadToEnd() & p.StandardError.ReadToEnd()
+        Dim p = Process.Start(New ProcessStartInfo(name, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim output = p.StandardOutput.ReadToEnd()
         p.WaitForExit()
         If p.ExitCode <> 0 Then Throw New ApplicationException(name & ": " & output)
     End Sub
@@ -331,59 +319,53 @@ Partial Public NotInheritable Class MainForm
     Private Sub SigningKeystoreToolStripMenuItem_Click()
         Dim dialog As New OpenFileDialog With {.Filter = "Keystore|*.keystore;*.jks", .CheckFileExists = False}
         If dialog.ShowDialog() <> DialogResult.OK Then Return
-        Dim name = InputBox("Key alias:", , "release")
-        If name = "" Then Return
-        Dim password = InputBox("Keystore password:")
+        Dim name = InputBox("Key alias:", , "release"), password = If(name = "", "", InputBox("Keystore password:"))
         If password = "" Then Return
-        Try
-            If Not File.Exists(dialog.FileName) Then NewKey(dialog.FileName, name, password, TextBox8.Text)
-            keystore = dialog.FileName : keyAlias = name : keyPassword = password
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        If Not File.Exists(dialog.FileName) Then Report(Sub() NewKey(dialog.FileName, name, password, TextBox8.Text))
+        If File.Exists(dialog.FileName) Then keystore = dialog.FileName : keyAlias = name : keyPassword = password
+    End Sub
+
+    Private Sub Refuse(fault As Boolean, message As String)
+        If fault Then Throw New ApplicationException(message)
     End Sub
 
     Friend Function MakeApk(release As Boolean) As String
-        Dim name = TextBox8.Text
-        If name = "" Then Throw New ApplicationException("Enter the app name.")
-        For Each part In {TextBox5.Text, TextBox6.Text, TextBox7.Text}
-            If Not part Like "[a-z]*" Then Throw New ApplicationException("Each part of the package name must start with a letter.")
-        Next
-        If local.Checked And TextBox1.Text = "" Then Throw New ApplicationException("Choose the website folder first.")
-        If web.Checked And TextBox3.Text = "" Then Throw New ApplicationException("Enter the website address first.")
-        If Not Directory.Exists(TextBox2.Text) Then Throw New ApplicationException("Choose the output folder first.")
-        If release And keystore = "" Then Throw New ApplicationException("Set the signing keystore first (Build > Signing keystore).")
-        Dim dir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()), assets = Path.Combine(dir, "assets")
+        Dim name = TextBox8.Text, package = TextBox5.Text & "." & TextBox6.Text & "." & TextBox7.Text
+        Dim dir = Path.GetTempPath() & Path.GetRandomFileName() & "/", assets = dir & "assets/"
+        Refuse(name = "", "Enter the app name.")
+        Refuse(("." & package & ".") Like "*.[!a-z]*", "Each part of the package name must start with a letter.")
+        Site()
+        Refuse(Not Directory.Exists(TextBox2.Text), "Choose the output folder first.")
+        Refuse(release And keystore = "", "Set the signing keystore first (Build > Signing keystore).")
         Directory.CreateDirectory(assets)
-        Dim manifest = <manifest xmlns:android="http://schemas.android.com/apk/res/android" package=<%= TextBox5.Text & "." & TextBox6.Text & "." & TextBox7.Text %>
-                           android:versionCode=<%= TextBox11.Text %> android:versionName=<%= TextBox9.Text %>>
-                           <uses-sdk android:minSdkVersion=<%= Val(ComboBox3.Text) %>/>
-                           <uses-permission android:name="android.permission.INTERNET"/>
-                           <uses-permission android:name="android.permission.ACCESS_FINE_LOCATION"/>
-                           <application android:label=<%= name %> android:icon="@mipmap/ic_launcher">
-                               <activity android:name=".MainActivity" android:screenOrientation=<%= If(portrait.Checked, "portrait", If(landscape.Checked, "landscape", "unspecified")) %>/>
-                           </application>
-                       </manifest>
+        Dim manifest = <manifest xmlns:android="http://schemas.android.com/apk/res/android" package=<%= package %>
+            android:versionCode=<%= TextBox11.Text %> android:versionName=<%= TextBox9.Text %>>
+            <uses-sdk android:minSdkVersion=<%= Val(ComboBox3.Text) %>/>
+            <uses-permission android:name="android.permission.INTERNET"/>
+            <uses-permission android:name="android.permission.ACCESS_FINE_LOCATION"/>
+            <application android:label=<%= name %> android:icon="@mipmap/ic_launcher">
+                <activity android:name=".MainActivity" android:screenOrientation=<%= If(portrait.Checked, "portrait", If(landscape.Checked, "landscape", "unspecified")) %>/>
+            </application>
+        </manifest>
         If Not gpsPromptCheck.Checked Then manifest.<uses-permission>(1).Remove()
-        manifest.Save(Path.Combine(dir, "AndroidManifest.xml"))
-        File.WriteAllText(Path.Combine(assets, "app.properties"), ProjectText())
-        If local.Checked Then FileIO.FileSystem.CopyDirectory(TextBox1.Text, Path.Combine(assets, "www"))
-        If RadioButton7.Checked And TextBox10.Text <> "" Then File.Copy(TextBox10.Text, Path.Combine(assets, "splash" & Path.GetExtension(TextBox10.Text)))
-        If ComboBox1.SelectedIndex = 2 And wheelbox.ImageLocation <> "" Then File.Copy(wheelbox.ImageLocation, Path.Combine(assets, "wheel.gif"))
-        If RadioButton4.Checked And TextBox4.Text <> "" Then File.Copy(TextBox4.Text, Path.Combine(assets, "offline.html"))
+        manifest.Save(dir & "AndroidManifest.xml")
+        File.WriteAllText(assets & "app.properties", ProjectText())
+        If local.Checked Then FileIO.FileSystem.CopyDirectory(TextBox1.Text, assets & "www")
+        If RadioButton7.Checked And TextBox10.Text <> "" Then File.Copy(TextBox10.Text, assets & "splash" & Path.GetExtension(TextBox10.Text))
+        If ComboBox1.SelectedIndex = 2 And wheelbox.ImageLocation <> "" Then File.Copy(wheelbox.ImageLocation, assets & "wheel.gif")
+        If RadioButton4.Checked And TextBox4.Text <> "" Then File.Copy(TextBox4.Text, assets & "offline.html")
         If PictureBox2.ImageLocation <> "" Then
             Using icon = Image.FromFile(PictureBox2.ImageLocation)
-                Dim sizes = {48, 72, 96, 144, 192}, densities = {"mdpi", "hdpi", "xhdpi", "xxhdpi", "xxxhdpi"}
                 For i = 0 To 4
-                    Dim folder = Directory.CreateDirectory(Path.Combine(dir, "res", "mipmap-" & densities(i))).FullName
-                    Call New Bitmap(icon, sizes(i), sizes(i)).Save(Path.Combine(folder, "ic_launcher.png"), Imaging.ImageFormat.Png)
+                    Dim size = {48, 72, 96, 144, 192}(i), folder = dir & "res/mipmap-" & {"m", "h", "xh", "xxh", "xxxh"}(i) & "dpi/"
+                    Directory.CreateDirectory(folder)
+                    Call New Bitmap(icon, size, size).Save(folder & "ic_launcher.png")
                 Next
             End Using
         End If
         Dim apk = Path.Combine(TextBox2.Text, name & If(release, "", "-test") & ".apk")
         File.Delete(apk)
         Compression.ZipFile.CreateFromDirectory(dir, apk)
-        Directory.Delete(dir, True)
         Dim store = keystore, account = keyAlias, password = keyPassword
         If Not release Then
             store = Path.Combine(Application.UserAppDataPath, "debug.keystore") : account = "androiddebugkey" : password = "android"
@@ -393,34 +375,29 @@ Partial Public NotInheritable Class MainForm
         Return apk
     End Function
 
-    'The project as "name=value" lines: each text box, check box, radio button, combo box and picture under its field name.
     Friend Function ProjectText() As String
         Dim text = ""
-        For Each field In GetType(MainForm).GetProperties(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly)
-            Dim value = field.GetValue(Me)
-            If Setting(value) IsNot Nothing Then text &= field.Name & "=" & CallByName(value, Setting(value), CallType.Get) & vbLf
+        For Each field In GetType(MainForm).GetProperties(Fields)
+            If Setting(field) <> "" Then text &= field.Name & "=" & CallByName(field.GetValue(Me), Setting(field), CallType.Get) & vbLf
         Next
-        Return text & "adUnitId=" & adUnitId & vbLf & "pushAppId=" & pushAppId & vbLf
+        Return text & "adUnitId=" & adUnitId & vbLf & "pushAppId=" & pushAppId
     End Function
 
-    Private Function Setting(control As Object) As String
-        If TypeOf control Is TextBox Or TypeOf control Is ComboBox Then Return "Text"
-        If TypeOf control Is CheckBox Or TypeOf control Is RadioButton Then Return "Checked"
-        If TypeOf control Is PictureBox Then Return "ImageLocation"
-        Return Nothing
+    Private Function Setting(field As Reflection.PropertyInfo) As String
+        Select Case field?.PropertyType.Name
+            Case "TextBox", "ComboBox" : Return "Text"
+            Case "CheckBox", "RadioButton" : Return "Checked"
+            Case "PictureBox" : Return "ImageLocation"
+        End Select
+        Return ""
     End Function
 
     Friend Sub LoadProject(text As String)
         For Each line In text.Split(vbLf)
-            Dim pair = line.Split({"="c}, 2)
-            If pair(0) = "adUnitId" Then
-                adUnitId = pair(1)
-            ElseIf pair(0) = "pushAppId" Then
-                pushAppId = pair(1)
-            ElseIf GetType(MainForm).GetProperty(pair(0), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) IsNot Nothing Then
-                Dim control = GetType(MainForm).GetProperty(pair(0), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Me)
-                If Setting(control) IsNot Nothing Then CallByName(control, Setting(control), CallType.Let, pair(1))
-            End If
+            Dim pair = line.Split({"="c}, 2), field = GetType(MainForm).GetProperty(pair(0), Fields)
+            If Setting(field) <> "" Then CallByName(field.GetValue(Me), Setting(field), CallType.Let, pair(1))
+            If pair(0) = "adUnitId" Then adUnitId = pair(1)
+            If pair(0) = "pushAppId" Then pushAppId = pair(1)
         Next
     End Sub
 
@@ -483,17 +460,12 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub ActivateNowToolStripMenuItem_Click()
         Dim key = InputBox("Licence key:")
-        If key = "" Then
-            MessageBox.Show("Enter your licence key.")
-        Else
-            MessageBox.Show(If(Activate(key), "Pro is active.", "This licence key is not valid."))
-        End If
+        MessageBox.Show(If(key = "", "Enter your licence key.", If(Activate(key), "Pro is active.", "This licence key is not valid.")))
     End Sub
 
-    'Asks the licence server; only its answer "valid" turns Pro on.
     Friend Overloads Function Activate(key As String) As Boolean
         Try
-            If New Net.WebClient().DownloadString(Configuration.ConfigurationManager.AppSettings("Website") & "licence?key=" & Uri.EscapeDataString(key)) = "valid" Then pro = True : Return True
+            If New Net.WebClient().DownloadString(website & "licence?key=" & Uri.EscapeDataString(key)) = "valid" Then pro = True : Return True
         Catch
         End Try
         Return False
