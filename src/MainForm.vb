@@ -395,6 +395,7 @@ Partial Public NotInheritable Class MainForm
     Friend Sub LoadProject(text As String)
         For Each line In text.Split(vbLf)
             Dim pair = line.Split({"="c}, 2), field = GetType(MainForm).GetProperty(pair(0), Fields)
+            If Setting(field) = "ImageLocation" Then field.GetValue(Me).Image = Nothing
             If Setting(field) <> "" Then CallByName(field.GetValue(Me), Setting(field), CallType.Let, pair(1))
             If pair(0) = "adUnitId" Then adUnitId = pair(1)
             If pair(0) = "pushAppId" Then pushAppId = pair(1)
