@@ -3,8 +3,8 @@ Partial Public NotInheritable Class MainForm
     ''' InitializeComponent must run first, because it creates the controls these handlers attach
     ''' to; attaching before it would throw on a Nothing field.
     ''' </summary>
-    Public Sub New() 'start constructor'
-        InitializeComponent() 'initialize components'
+    Public Sub New()
+        InitializeComponent()
         AddHandler Me.FormClosing, AddressOf MainForm_FormClosing
         ' Load is raised after the constructor returns, when the form is first shown, so attaching
         ' it here is early enough.
@@ -69,7 +69,7 @@ Partial Public NotInheritable Class MainForm
         AddHandler pushconfbtn.Click, AddressOf pushconfbtn_Click
         AddHandler SigningKeystoreToolStripMenuItem.Click, AddressOf SigningKeystoreToolStripMenuItem_Click
         AddHandler DocumentationToolStripMenuItem.Click, AddressOf DocumentationToolStripMenuItem_Click
-    End Sub 'end constructor'
+    End Sub
     Private pro As Boolean
     Private adUnitId, pushAppId As String
     Private blank, saved, keystore, keyAlias, keyPassword As String
